@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -687,4 +688,51 @@ Partial Class Form1
     Friend WithEvents ProBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents TextBox As System.Windows.Forms.TextBox
     Friend WithEvents lock As System.Windows.Forms.Button
+    Friend WithEvents un_lock As System.Windows.Forms.Button
+    Friend WithEvents Fast As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents lock_status As System.Windows.Forms.Label
+    Friend WithEvents unlock_1 As System.Windows.Forms.Button
+    Friend WithEvents pro_mode As System.Windows.Forms.Button
+    Friend WithEvents expl As System.Windows.Forms.Button
+    Friend WithEvents yh As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ins_gp As System.Windows.Forms.Button
+    Friend WithEvents lanshare As System.Windows.Forms.Button
+    Friend WithEvents uninstall2 As System.Windows.Forms.Button
+    Friend WithEvents compmgmt As System.Windows.Forms.Button
+    Friend WithEvents msconfig As System.Windows.Forms.Button
+    Friend WithEvents spool As System.Windows.Forms.Button
+    Friend WithEvents appdata As System.Windows.Forms.Button
+    Friend WithEvents ncpa As System.Windows.Forms.Button
+    Friend WithEvents task As System.Windows.Forms.Button
+    Friend WithEvents taskmsg As System.Windows.Forms.Button
+    Friend WithEvents services As System.Windows.Forms.Button
+    Friend WithEvents control As System.Windows.Forms.Button
+    Friend WithEvents Ver As System.Windows.Forms.Label
+    Friend WithEvents info As System.Windows.Forms.Label
+    Friend WithEvents SController As System.ServiceProcess.ServiceController
+    Friend WithEvents softmage As System.Windows.Forms.Button
+    Friend WithEvents softlist As System.Windows.Forms.ListBox
+    Friend WithEvents xtyh As System.Windows.Forms.GroupBox
+    Friend WithEvents win11 As System.Windows.Forms.CheckBox
+    Friend WithEvents nocort As System.Windows.Forms.CheckBox
+    Friend WithEvents network As System.Windows.Forms.CheckBox
+    Friend WithEvents yuhua_back As System.Windows.Forms.Button
+    Friend WithEvents start_yuhua As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents selectall As System.Windows.Forms.CheckBox
+    Friend WithEvents closeser As System.Windows.Forms.CheckBox
+    Friend WithEvents show_icon As System.Windows.Forms.CheckBox
+    Friend WithEvents closedefender As System.Windows.Forms.CheckBox
+    Friend WithEvents noupdata As System.Windows.Forms.CheckBox
+    Friend WithEvents softmgr As System.Windows.Forms.GroupBox
+    Friend WithEvents xiezai As System.Windows.Forms.Button
+    Friend WithEvents softmgr_back As System.Windows.Forms.Button
+    Friend WithEvents wb2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents pingbi As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
 End Class
