@@ -10,4 +10,8 @@ Partial Public Class Form1
         status.Text = "检测并卸载推广安装的软件：540"
 
     End Sub
+
+    Private Sub onekey_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles onekey.MouseMove
+        status.Text = "一键屏蔽广告弹窗进程"
+    End Sub
 End Class

@@ -22,4 +22,16 @@ Public Class Form1Tests
             Assert.Equal(New Drawing.Size(1, 1), form.Icon.Size) ' the placeholder in Form1.resx, not the default icon
         End Using
     End Sub
+
+    <Fact>
+    Public Sub HoverWritesEachButtonsHintIntoStatus()
+        Dim onMouseMove = GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Using form As New UBOX.Form1()
+            For Each hint In {({"unins", "检测并卸载推广安装的软件：540"}), ({"onekey", "一键屏蔽广告弹窗进程"}),
+                              ({"Fast", "删启动项，计划任务，后台服务，系统加速 817项"}), ({"unins", "检测并卸载推广安装的软件：540"})}
+                onMouseMove.Invoke(Find(form, hint(0)), {New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0)})
+                Assert.Equal(hint(1), Find(form, "status").Text)
+            Next
+        End Using
+    End Sub
 End Class
