@@ -14,4 +14,8 @@ Partial Public Class Form1
     Private Sub onekey_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles onekey.MouseMove
         status.Text = "一键屏蔽广告弹窗进程"
     End Sub
+
+    Private Sub ex_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ex.Click
+        Me.Close()
+    End Sub
 End Class

@@ -34,4 +34,22 @@ Public Class Form1Tests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ExitButtonClosesTheWindow()
+        Using form As New UBOX.Form1()
+            form.Show()
+            DirectCast(Find(form, "ex"), Button).PerformClick()
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EscGoesThroughTheCancelButton()
+        Using form As New UBOX.Form1()
+            form.Show()
+            GetType(Form).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {Keys.Escape})
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
 End Class
